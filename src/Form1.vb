@@ -132,8 +132,8 @@ Public Class Form1
             MsgBox("対応範囲は1394年以降です。")
             Exit Function
         Else
-            ' Years after 2005 bypass the table: 2010 gives 平成22.
-            If seireki > 2005 Then
+            ' Years after the table's last year, 1996, bypass it: 2010 gives 平成22.
+            If seireki > 1996 Then
                 wareki = seireki - 1988
                 swTextBox.Text = "平成" & wareki & "年"
                 swNenMae.Text = nowTime - seireki
