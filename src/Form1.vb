@@ -92,9 +92,9 @@ Public Class Form1
             End If
         Next i
 
-        ' Heisei years missing from the table are computed, e.g. 平成20 gives 2008. Str adds a
-        ' leading space.
-        If nengo = "平成" Then
+        ' Heisei years missing from the table, up to its last year 31, are computed, e.g. 平成20
+        ' gives 2008. Str adds a leading space.
+        If nengo = "平成" And wareki <= 31 Then
             wsTextBox.Text = Str(wareki + 1988)
             wsNenMae.Text = nowTime - Int(wsTextBox.Text)
         ElseIf flag Then
@@ -132,10 +132,13 @@ Public Class Form1
             MsgBox("対応範囲は1394年以降です。")
             Exit Function
         Else
-            ' Years after the table's last year, 1996, bypass it: 2010 gives 平成22.
+            ' Years after the table's last year, 1996, bypass it: 2010 gives 平成22, 2019 gives
+            ' 平成31年(令和元年) and 2020 gives 令和2.
             If seireki > 1996 Then
                 wareki = seireki - 1988
                 swTextBox.Text = "平成" & wareki & "年"
+                If seireki = 2019 Then swTextBox.Text = "平成31年(令和元年)"
+                If seireki > 2019 Then swTextBox.Text = "令和" & (seireki - 2018) & "年"
                 swNenMae.Text = nowTime - seireki
                 Exit Function
             End If

@@ -51,6 +51,8 @@ Public Class Form1Tests
         Assert.Equal(CStr(Today.Year - 1868), Field("swNenMae").Text)
         Assert.Equal("平成12年", Seireki("2000"))
         Assert.Equal("平成22年", Seireki("2010"))
+        Assert.Equal("平成31年(令和元年)", Seireki("2019"))
+        Assert.Equal("令和8年", Seireki("2026"))
     End Sub
 
     <Fact>
