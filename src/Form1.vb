@@ -43,7 +43,7 @@ Public Class Form1
     End Sub
 
     Private Sub warekiTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles warekiTextBox.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' 元 stands for year 1. Other text must start with a positive number.
             If warekiTextBox.Text = "元" Or Val(warekiTextBox.Text) > 0 Then
                 Call wsConvert()
@@ -112,7 +112,7 @@ Public Class Form1
     End Function
 
     Private Sub seirekiTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles seirekiTextBox.KeyPress
-        If e.KeyChar = Chr(13) And Val(seirekiTextBox.Text) > 0 Then
+        If e.KeyChar = ControlChars.Cr And Val(seirekiTextBox.Text) > 0 Then
             Call swConvert()
             e.Handled = True
         End If
