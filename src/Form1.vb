@@ -161,7 +161,7 @@ Public Class Form1
     End Function
 
     Private Sub noteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles noteButton.Click
-        Shell("notepad.exe readme.txt", 1)
+        Shell("notepad.exe readme.txt", AppWinStyle.NormalFocus)
     End Sub
 
 End Class
