@@ -47,7 +47,7 @@ Public Class Form1
             ' 元 stands for year 1. Other text must start with a positive number.
             If warekiTextBox.Text = "元" Or Val(warekiTextBox.Text) > 0 Then
                 Call wsConvert()
-                e.Handled = True    'Enter使倖効
+                e.Handled = True    'Enter無効
             End If
         End If
     End Sub
